@@ -63,14 +63,14 @@ Public Class frmAuthorise
                     oSoapHeader.UserName = cSession.UserName
                     oSoapHeader.Password = EncodePassword(cSession.Password)
                     DialogResult = DialogResult.OK
+                    Dim frm As New frmSettings
+                    frm.StartPosition = FormStartPosition.CenterScreen
+                    frm.Show()
                     If mbDerect Then
                         Me.Hide()
                     Else
                         Me.Close()
                     End If
-                    Dim frm As New frmSettings
-                    frm.StartPosition = FormStartPosition.CenterScreen
-                    frm.Show()
                 Else
                     MsgBox("User account has been locked." & vbNewLine & _
                                 "Please contact your administrator", MsgBoxStyle.Information, "Salestar Email Import")
@@ -198,7 +198,7 @@ Public Class frmAuthorise
 
     Private Function LoadMessageData() As DataSet
         Try
-            Dim authHeader As New ws.cSalestarAuthentication
+            Dim authHeader As New ws.cCalritroAuthentication
             Dim oDS As DataSet
             Dim ds As New DataSet
             Dim bFound As Boolean
@@ -302,6 +302,7 @@ Public Class frmAuthorise
         Else
             cSession.ServerPath = GetSetting("salestar", "Retail", "ServerPath", "http://10.0.0.40/V4_1/SalestarService/wsMain.asmx")
         End If
+        oWS = New ws.wsMainSoapClient("wsMainSoap", cSession.ServerPath)
         txtUrl.Text = cSession.ServerPath
         txtDealerCode.Text = mstrDealerCode
         cSession.DealerCode = mstrDealerCode

@@ -301,7 +301,7 @@ Namespace ws
         ''' has no Order. The matching response defines no header member.
         ''' </summary>
         <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://tempuri.org/salestarservices/wsMain")>  _
-        Public cSalestarAuthentication As cSalestarAuthentication
+        Public cSalestarAuthentication As cCalritroAuthentication
         
         ''' <summary>
         ''' LoggedInSiteID uses a different spelling from LogedInEmployeeID. Each field must keep
@@ -317,7 +317,7 @@ Namespace ws
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal cSalestarAuthentication As cSalestarAuthentication, ByVal LoggedInSiteID As Integer, ByVal strDealerCode As String)
+        Public Sub New(ByVal cSalestarAuthentication As cCalritroAuthentication, ByVal LoggedInSiteID As Integer, ByVal strDealerCode As String)
             MyBase.New
             Me.cSalestarAuthentication = cSalestarAuthentication
             Me.LoggedInSiteID = LoggedInSiteID

@@ -780,4 +780,104 @@ Namespace ws
             Me.TrackableItemByteListResult = TrackableItemByteListResult
         End Sub
     End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/calritroservices/wsMain")>  _
+    Partial Public Class cCalritroAuthentication
+        
+        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        Public Property UserName As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+        Public Property Password As String
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ServiceModel.ServiceContractAttribute([Namespace]:="http://tempuri.org/calritroservices/wsMain", ConfigurationName:="ws.wsMainSoap")>  _
+    Public Interface wsMainSoap
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/calritroservices/wsMain/EmployeeLogin", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function EmployeeLogin(ByVal request As EmployeeLoginRequest) As EmployeeLoginResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/calritroservices/wsMain/EmployeeListLogin", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function EmployeeListLogin(ByVal UserName As String, ByVal strDealerCode As String) As System.Data.DataSet
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/calritroservices/wsMain/EmployeeSaveLogin", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function EmployeeSaveLogin(ByVal EmployeeID As Integer, ByVal bAccountLocked As Boolean, ByVal ds As System.Data.DataSet, ByVal strDealerCode As String) As System.Data.DataSet
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/calritroservices/wsMain/MessageComposeSelect_Secure", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function MessageComposeSelect_Secure(ByVal request As MessageComposeSelect_SecureRequest) As MessageComposeSelect_SecureResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/calritroservices/wsMain/MessageComposeUpdate", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function MessageComposeUpdate(ByVal ds As System.Data.DataSet, ByVal strDealerCode As String) As System.Data.DataSet
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/salestarservices/wsMain/InitialisationRetailPrimaryByteList", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function InitialisationRetailPrimaryByteList(ByVal request As InitialisationRetailPrimaryByteListRequest) As InitialisationRetailPrimaryByteListResponse
+    End Interface
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+    Public Interface wsMainSoapChannel
+        Inherits wsMainSoap, System.ServiceModel.IClientChannel
+    End Interface
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+    Partial Public Class wsMainSoapClient
+        Inherits System.ServiceModel.ClientBase(Of wsMainSoap)
+        Implements wsMainSoap
+        
+        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
+            MyBase.New(endpointConfigurationName, remoteAddress)
+        End Sub
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Function wsMainSoap_EmployeeLogin(ByVal request As EmployeeLoginRequest) As EmployeeLoginResponse Implements wsMainSoap.EmployeeLogin
+            Return MyBase.Channel.EmployeeLogin(request)
+        End Function
+        
+        Public Function EmployeeLogin(ByVal username As String, ByVal password As String, ByRef employeeID As Integer, ByVal ApplicationID As Integer, ByVal MACAddress As String, ByVal PublicIP As String, ByVal InternalIP As String, ByVal SiteID As Integer, ByVal IsAccountLocked As Boolean, ByVal strDealerCode As String) As Boolean
+            Dim retVal As EmployeeLoginResponse = CType(Me,wsMainSoap).EmployeeLogin(New EmployeeLoginRequest(username, password, employeeID, ApplicationID, MACAddress, PublicIP, InternalIP, SiteID, IsAccountLocked, strDealerCode))
+            employeeID = retVal.employeeID
+            Return retVal.EmployeeLoginResult
+        End Function
+        
+        Public Function EmployeeListLogin(ByVal UserName As String, ByVal strDealerCode As String) As System.Data.DataSet Implements wsMainSoap.EmployeeListLogin
+            Return MyBase.Channel.EmployeeListLogin(UserName, strDealerCode)
+        End Function
+        
+        Public Function EmployeeSaveLogin(ByVal EmployeeID As Integer, ByVal bAccountLocked As Boolean, ByVal ds As System.Data.DataSet, ByVal strDealerCode As String) As System.Data.DataSet Implements wsMainSoap.EmployeeSaveLogin
+            Return MyBase.Channel.EmployeeSaveLogin(EmployeeID, bAccountLocked, ds, strDealerCode)
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Function wsMainSoap_MessageComposeSelect_Secure(ByVal request As MessageComposeSelect_SecureRequest) As MessageComposeSelect_SecureResponse Implements wsMainSoap.MessageComposeSelect_Secure
+            Return MyBase.Channel.MessageComposeSelect_Secure(request)
+        End Function
+        
+        Public Function MessageComposeSelect_Secure(ByVal cCalritroAuthentication As cCalritroAuthentication, ByVal MessageID As Integer, ByVal strDealerCode As String) As System.Data.DataSet
+            Return CType(Me,wsMainSoap).MessageComposeSelect_Secure(New MessageComposeSelect_SecureRequest(cCalritroAuthentication, MessageID, strDealerCode)).MessageComposeSelect_SecureResult
+        End Function
+        
+        Public Function MessageComposeUpdate(ByVal ds As System.Data.DataSet, ByVal strDealerCode As String) As System.Data.DataSet Implements wsMainSoap.MessageComposeUpdate
+            Return MyBase.Channel.MessageComposeUpdate(ds, strDealerCode)
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Function wsMainSoap_InitialisationRetailPrimaryByteList(ByVal request As InitialisationRetailPrimaryByteListRequest) As InitialisationRetailPrimaryByteListResponse Implements wsMainSoap.InitialisationRetailPrimaryByteList
+            Return MyBase.Channel.InitialisationRetailPrimaryByteList(request)
+        End Function
+        
+        Public Function InitialisationRetailPrimaryByteList(ByVal EmployeeID As Integer, ByVal SiteID As Integer, ByVal ApplicationId As Integer, ByVal strDealerCode As String) As Byte()
+            Return CType(Me,wsMainSoap).InitialisationRetailPrimaryByteList(New InitialisationRetailPrimaryByteListRequest(EmployeeID, SiteID, ApplicationId, strDealerCode)).InitialisationRetailPrimaryByteListResult
+        End Function
+    End Class
 End Namespace

@@ -1,0 +1,3 @@
+Public Class frmSettings
+
+End Class
