@@ -34,6 +34,7 @@ Public Class frmAuthorise
             bAuthorise = False
             Cursor = cSession.BusyMousePointer
             bFound = oWS.EmployeeLogin(txtUserName.Text.Trim, EncodePassword(txtPassword.Text.Trim), iEmployeeID, 2, strMacAddress, strIPAddress, strIPAddress, lngSiteID, bAuthorise, cSession.DealerCode)
+            dsEmployee = oWS.EmployeeListLogin(txtUserName.Text.Trim, cSession.DealerCode)
             Cursor = cSession.NormalMousePointer
 
             If bFound Then
@@ -217,7 +218,7 @@ Public Class frmAuthorise
                     End If
                 End If
 
-                Return ds
+                Return oDS
             Catch exW As Web.Services.Protocols.SoapException
                 Dim s As String = exW.Message
                 If s.Contains("Authentication failed") Then
