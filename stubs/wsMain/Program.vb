@@ -29,7 +29,7 @@ Module Program
 
     Private Sub Answer(ByVal oContext As HttpListenerContext)
         Dim oRequest As New XmlDocument
-        oRequest.LoadXml(New StreamReader(oContext.Request.InputStream).ReadToEnd)
+        oRequest.Load(oContext.Request.InputStream)
         Dim oNames As New XmlNamespaceManager(oRequest.NameTable)
         oNames.AddNamespace("soap", SoapNamespace)
         Dim oCall As XmlElement = CType(oRequest.SelectSingleNode("/soap:Envelope/soap:Body/*", oNames), XmlElement)
@@ -40,8 +40,7 @@ Module Program
 
         oContext.Response.StatusCode = If(bServed, 200, 500)
         oContext.Response.ContentType = "text/xml; charset=utf-8"
-        Dim oBody As New MemoryStream
-        Using oWriter As XmlWriter = XmlWriter.Create(oBody, New XmlWriterSettings With {.Encoding = New UTF8Encoding(False)})
+        Using oWriter As XmlWriter = XmlWriter.Create(oContext.Response.OutputStream, New XmlWriterSettings With {.Encoding = New UTF8Encoding(False)})
             oWriter.WriteStartElement("soap", "Envelope", SoapNamespace)
             oWriter.WriteStartElement("soap", "Body", SoapNamespace)
             If Not bServed Then
@@ -72,8 +71,6 @@ Module Program
             End If
             oWriter.WriteEndDocument()
         End Using
-        oContext.Response.ContentLength64 = oBody.Length
-        oContext.Response.OutputStream.Write(oBody.ToArray, 0, CInt(oBody.Length))
     End Sub
 
     Private Function Arg(ByVal oCall As XmlElement, ByVal strName As String) As String
