@@ -186,11 +186,11 @@ Public Class frmAuthorise
                         ds.Tables("tblEmployee").Rows(0)("bAccountLocked") = True
                         iEmployeeID = CInt(ds.Tables("tblEmployee").Rows(0)("EmployeeID"))
                         dsEmployee.Merge(oWS.EmployeeSaveLogin(iEmployeeID, True, ds, cSession.DealerCode))
-
+                        Return True
                     End If
                 End If
             End If
-            Return True
+            Return False
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Salestar Email Import", MessageBoxButtons.OK, MessageBoxIcon.Error)
             LockEmployee = False
