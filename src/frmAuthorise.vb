@@ -128,12 +128,12 @@ Public Class frmAuthorise
         Try
             cboSite.DataSource = Nothing
             Cursor = Cursors.AppStarting
-            SaveSetting("salestar", "Retail", "ServerPath", txtUrl.Text)
             SaveSetting("salestar", "Retail", "DealerCode", Trim(txtDealerCode.Text))
             mstrDealerCode = Trim(txtDealerCode.Text)
             cSession.DealerCode = mstrDealerCode
             cSession.ServerPath = txtUrl.Text
             oWS = New ws.wsMainSoapClient("wsMainSoap", cSession.ServerPath)
+            SaveSetting("salestar", "Retail", "ServerPath", txtUrl.Text)
             btnSetServiceAddress.Enabled = False
 
             btnSetServiceAddress.Enabled = True
@@ -141,6 +141,7 @@ Public Class frmAuthorise
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             btnSetServiceAddress.Enabled = True
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Salestar Email Import")
         End Try
     End Sub
 

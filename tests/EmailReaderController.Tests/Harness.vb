@@ -62,9 +62,14 @@ Public Class Harness
 
     ''' <summary>Types the user name and password and clicks Log In; returns the texts of the message boxes, each answered with OK.</summary>
     Public Shared Function LogIn(ByVal frm As frmAuthorise, ByVal strUserName As String, ByVal strPassword As String) As List(Of String)
-        Dim lstMessages As New List(Of String)
         frm.txtUserName.Text = strUserName
         frm.txtPassword.Text = strPassword
+        Return Click(frm.btnOk)
+    End Function
+
+    ''' <summary>Clicks the button; returns the texts of the message boxes, each answered with OK.</summary>
+    Public Shared Function Click(ByVal btn As Button) As List(Of String)
+        Dim lstMessages As New List(Of String)
         Using oTimer As New Timer With {.Interval = 100}
             AddHandler oTimer.Tick, Sub()
                                         For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToArray
@@ -76,7 +81,7 @@ Public Class Harness
                                         Next
                                     End Sub
             oTimer.Start()
-            frm.btnOk.PerformClick()
+            btn.PerformClick()
         End Using
         Return lstMessages
     End Function

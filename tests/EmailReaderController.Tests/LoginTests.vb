@@ -33,6 +33,12 @@ Public Class LoginTests
         frmNext.Show()
         Assert.AreEqual(Harness.ServiceUrl, frmNext.txtUrl.Text)
         Assert.AreEqual("T1", frmNext.txtDealerCode.Text)
+
+        frmNext.txtUrl.Text = "not a url"
+        Assert.AreEqual(1, Harness.Click(frmNext.btnSetServiceAddress).Count, "an address the client can't take: the error is shown")
+        Dim frmAfterBadUrl As New frmAuthorise
+        frmAfterBadUrl.Show()
+        Assert.AreEqual(Harness.ServiceUrl, frmAfterBadUrl.txtUrl.Text, "and it is not saved")
     End Sub
 
     <Test>
