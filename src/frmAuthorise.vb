@@ -94,8 +94,7 @@ Public Class frmAuthorise
                                 dsMessageData = LoadMessageData()
                                 '' Send messages here
                                 For Each dr As DataRow In dsRecievers.Tables("tblEmployeeIDsForGroupList").Rows
-                                    Dim r = CInt(dr("EmployeeID"))
-                                    SendMessage(dsMessageData, AdminId, r)
+                                    SendMessage(dsMessageData, AdminId, CInt(dr("EmployeeID")))
                                 Next
                                 UpdateData(dsMessageData)
                             End If
@@ -316,8 +315,7 @@ Public Class frmAuthorise
 
     Private Sub LoadData()
         Try
-            Dim MacAddress As String = GetMACAddress()
-            cSession.MacAddress = MacAddress
+            cSession.MacAddress = GetMACAddress()
             FillSites()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Salestar Email Import")
