@@ -174,8 +174,8 @@ Public Class frmAuthorise
     End Sub
 
     Private Function LockEmployee() As Boolean
-        ' 2. Save that record as locked true
-        ' 3. Merge that Employee datarow to our current dataset
+        ' Save that record as locked true
+        ' Merge that Employee datarow to our current dataset
         Dim ds As New DataSet
         Dim iEmployeeID As Integer
         Try
